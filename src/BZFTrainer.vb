@@ -392,6 +392,7 @@ GlReP:
                             End If
                         Else
                             hsOG = ""
+                            hsoflaG = 0
                         End If
                         SprucH = kzkU
                         SprucH = Trim(SprucH) & " tax hp " & Trim(kennZ(hP, 0)) & " ! RW " & kennZ(rwY, "RW") & " ! via " & kennZ(tW, 0)
@@ -796,6 +797,7 @@ GlReP:
                             End If
                         Else
                             hsOG = ""
+                            hsoflaG = 0
                         End If
                         ' This second pass overwrites hsOG from the block above with a list
                         ' without "!" pauses. Case 35 appends this form.
