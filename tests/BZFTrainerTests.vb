@@ -17,6 +17,12 @@ Public Class BZFTrainerTests
         Return Protokoll(f).Split(Chr(10)).Where(Function(z) z.StartsWith(anfang)).ToArray()
     End Function
 
+    Private Sub StarteAbflug()
+        Using New Dialoge("S", "0")
+            Klick(f, "StartFU")
+        End Using
+    End Sub
+
     <Fact>
     Public Sub StartLoadsTheSixFiles()
         For Each tabelle As String In {"Antwort", "Bodenstelle", "KBRunwaysStart", "KBRunwaysLandung", "Zufall"}
@@ -79,9 +85,7 @@ Public Class BZFTrainerTests
 
     <Fact>
     Public Sub RepeatLogsTheLastCallAgain()
-        Using New Dialoge("S", "0")
-            Klick(f, "StartFU")
-        End Using
+        StarteAbflug()
         Klick(f, "Weiter")
         Klick(f, "Wiederholen")
         Dim boden As String() = Zeilen("B:")
@@ -91,9 +95,7 @@ Public Class BZFTrainerTests
 
     <Fact>
     Public Sub CancelEndsTheExercise()
-        Using New Dialoge("S", "0")
-            Klick(f, "StartFU")
-        End Using
+        StarteAbflug()
         Klick(f, "Abbrechen")
         Assert.False(Teil(f, "Senden").Visible)
         Assert.Single(Zeilen("Abbruch des Benutzers"))
@@ -132,9 +134,7 @@ Public Class BZFTrainerTests
 
     <Fact>
     Public Sub CheckBoxesShowAndHide()
-        Using New Dialoge("S", "0")
-            Klick(f, "StartFU")
-        End Using
+        StarteAbflug()
         Assert.True(Teil(f, "Label2").Visible)
         CType(Teil(f, "TextBoden"), CheckBox).Checked = False
         Assert.False(Teil(f, "Label2").Visible)
@@ -150,9 +150,7 @@ Public Class BZFTrainerTests
     <Fact>
     Public Sub EnglishShowsTheEnglishTexts()
         Teil(f, "SprachCombo").Text = "English"
-        Using New Dialoge("S", "0")
-            Klick(f, "StartFU")
-        End Using
+        StarteAbflug()
         Klick(f, "Weiter")
         Assert.Equal("Bodenstelle: Delta Echo Mike Delta Victor Cologne Bonn Ground ", Teil(f, "Label2").Text)
         Assert.StartsWith("Flugzeug: Delta Echo Mike Delta Victor Cessna 172 position", Teil(f, "Label3").Text)
@@ -161,12 +159,36 @@ Public Class BZFTrainerTests
     <Fact>
     Public Sub CallsignIsSpelledInFullAndShort()
         Teil(f, "Kennzeichen").Text = "DABCX"
-        Using New Dialoge("S", "0")
-            Klick(f, "StartFU")
-        End Using
+        StarteAbflug()
         Assert.Equal("Flugzeug: Köln/Bonn Rollkontrolle Delta Alfa Bravo Charlie X-Ray ", Teil(f, "Label3").Text)
         Klick(f, "Weiter")
         Klick(f, "Weiter")
         Assert.StartsWith("Flugzeug: Delta Charlie X-Ray ", Teil(f, "Label3").Text)
+    End Sub
+
+    Private Sub Kreuzen(ByVal tabelle As String, ByVal bahnen As String)
+        For Each zeile As DataRow In Daten(f).Tables(tabelle).Rows
+            zeile(3) = bahnen
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' A runway with no hold-short runways announced asks for no crossing, even after an exercise
+    ''' that crossed one.
+    ''' </summary>
+    <Theory>
+    <InlineData("StartFU", "KBRunwaysStart")>
+    <InlineData("LandungFU", "KBRunwaysLandung")>
+    Public Sub NoCrossingAfterACrossing(ByVal knopf As String, ByVal tabelle As String)
+        Kreuzen(tabelle, "14L")
+        For lauf As Integer = 1 To 30
+            Durchlauf(f, knopf, "S")
+            If Protokoll(f).Contains("erbitte Kreuzen der Piste") Then Exit For
+        Next
+        Assert.Contains("erbitte Kreuzen der Piste Eins Vier links", Protokoll(f))
+        Kreuzen(tabelle, "")
+        Teil(f, "Protokoll").Text = ""
+        Durchlauf(f, knopf, "S")
+        Assert.DoesNotContain("Kreuzen", Protokoll(f))
     End Sub
 End Class
