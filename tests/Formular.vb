@@ -1,3 +1,4 @@
+' The tests share one UI and Application.OpenForms, so they run one at a time.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
