@@ -24,7 +24,7 @@ Public Class BZFTrainerTests
     End Sub
 
     <Fact>
-    Public Sub StartLoadsTheSixFiles()
+    Public Sub StartLoadsTheExerciseTables()
         For Each tabelle As String In {"Antwort", "Bodenstelle", "KBRunwaysStart", "KBRunwaysLandung", "Zufall"}
             Assert.True(Daten(f).Tables(tabelle).Rows.Count >= 3, tabelle)
         Next
