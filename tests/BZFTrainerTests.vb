@@ -17,12 +17,6 @@ Public Class BZFTrainerTests
         Return Protokoll(f).Split(Chr(10)).Where(Function(z) z.StartsWith(anfang)).ToArray()
     End Function
 
-    Private Sub StarteAbflug()
-        Using New Dialoge("S", "0")
-            Klick(f, "StartFU")
-        End Using
-    End Sub
-
     <Fact>
     Public Sub StartLoadsTheExerciseTables()
         For Each tabelle As String In {"Antwort", "Bodenstelle", "KBRunwaysStart", "KBRunwaysLandung", "Zufall"}
@@ -58,9 +52,7 @@ Public Class BZFTrainerTests
                 New String() {"W", "westlich von Whiskey Höhe Eins tausend Fünf hundert"},
                 New String() {"N", "nördlich von November Höhe Zwo tausend Drei hundert"},
                 New String() {"X", "südlich von X-Ray Höhe Zwo tausend Drei hundert"}}
-            Using New Dialoge(fall(0), "0")
-                Klick(f, "LandungFU")
-            End Using
+            Starte(f, "LandungFU", fall(0))
             Klick(f, "Weiter")
             Assert.Contains("Position Eins Null Meilen " & fall(1), Teil(f, "Label3").Text)
         Next
@@ -68,9 +60,7 @@ Public Class BZFTrainerTests
 
     <Fact>
     Public Sub CopyDrillPlaysAsManyTermsAsAsked()
-        Using New Dialoge("4", "0")
-            Klick(f, "KopierenFU")
-        End Using
+        Starte(f, "KopierenFU", "4")
         Assert.Equal(4, Zeilen("B:").Length)
     End Sub
 
@@ -85,7 +75,7 @@ Public Class BZFTrainerTests
 
     <Fact>
     Public Sub RepeatLogsTheLastCallAgain()
-        StarteAbflug()
+        Starte(f, "StartFU", "S")
         Klick(f, "Weiter")
         Klick(f, "Wiederholen")
         Dim boden As String() = Zeilen("B:")
@@ -95,7 +85,7 @@ Public Class BZFTrainerTests
 
     <Fact>
     Public Sub CancelEndsTheExercise()
-        StarteAbflug()
+        Starte(f, "StartFU", "S")
         Klick(f, "Abbrechen")
         Assert.False(Teil(f, "Senden").Visible)
         Assert.Single(Zeilen("Abbruch des Benutzers"))
@@ -134,7 +124,7 @@ Public Class BZFTrainerTests
 
     <Fact>
     Public Sub CheckBoxesShowAndHide()
-        StarteAbflug()
+        Starte(f, "StartFU", "S")
         Assert.True(Teil(f, "Label2").Visible)
         CType(Teil(f, "TextBoden"), CheckBox).Checked = False
         Assert.False(Teil(f, "Label2").Visible)
@@ -150,7 +140,7 @@ Public Class BZFTrainerTests
     <Fact>
     Public Sub EnglishShowsTheEnglishTexts()
         Teil(f, "SprachCombo").Text = "English"
-        StarteAbflug()
+        Starte(f, "StartFU", "S")
         Klick(f, "Weiter")
         Assert.Equal("Bodenstelle: Delta Echo Mike Delta Victor Cologne Bonn Ground ", Teil(f, "Label2").Text)
         Assert.StartsWith("Flugzeug: Delta Echo Mike Delta Victor Cessna 172 position", Teil(f, "Label3").Text)
@@ -159,7 +149,7 @@ Public Class BZFTrainerTests
     <Fact>
     Public Sub CallsignIsSpelledInFullAndShort()
         Teil(f, "Kennzeichen").Text = "DABCX"
-        StarteAbflug()
+        Starte(f, "StartFU", "S")
         Assert.Equal("Flugzeug: Köln/Bonn Rollkontrolle Delta Alfa Bravo Charlie X-Ray ", Teil(f, "Label3").Text)
         Klick(f, "Weiter")
         Klick(f, "Weiter")

@@ -22,11 +22,16 @@ Public Module Formular
         Return f.GetType().GetProperty("BzfDataXMLSet", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)
     End Function
 
-    ''' <summary>Starts the exercise, answers its InputBoxes, clicks Weiter until the panel hides.</summary>
-    Public Sub Durchlauf(ByVal f As BZFTrainer, ByVal knopf As String, ByVal punkt As String)
-        Using New Dialoge(punkt, "0")
+    ''' <summary>Clicks an exercise's button and answers its two InputBoxes: the given answer, then speed 0.</summary>
+    Public Sub Starte(ByVal f As BZFTrainer, ByVal knopf As String, ByVal eingabe As String)
+        Using New Dialoge(eingabe, "0")
             Klick(f, knopf)
         End Using
+    End Sub
+
+    ''' <summary>Starts the exercise, then clicks Weiter until the panel hides.</summary>
+    Public Sub Durchlauf(ByVal f As BZFTrainer, ByVal knopf As String, ByVal punkt As String)
+        Starte(f, knopf, punkt)
         For schritt As Integer = 1 To 300
             If Not Teil(f, "Senden").Visible Then Return
             Klick(f, "Weiter")
