@@ -1260,6 +1260,7 @@ GlReP:
         Dim AP As String
         Dim zeilNr As Int32
         alteAntwort = ""
+        AntW = ""
         pAT = System.Reflection.Assembly.GetExecutingAssembly.Location
         i = Len(pAT)
         While i >= 1
@@ -1327,6 +1328,7 @@ GlReP:
         ' Zahlenübung
 
         alteAntwort = ""
+        AntW = ""
         Randomize()
         speedY = 0
         Protokoll.SelectionFont = New Font("Arial Narrow", 8, FontStyle.Bold)

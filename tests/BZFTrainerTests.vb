@@ -17,6 +17,12 @@ Public Class BZFTrainerTests
         Return Protokoll(f).Split(Chr(10)).Where(Function(z) z.StartsWith(anfang)).ToArray()
     End Function
 
+    ''' <summary>The runway tokens lu and taxeofrw are followed by RW, so their texts hold no runway word.</summary>
+    Private Sub KeinDoppeltesPistenwort()
+        Assert.DoesNotContain("Piste Piste", Protokoll(f))
+        Assert.DoesNotContain("runway runway", Protokoll(f))
+    End Sub
+
     <Fact>
     Public Sub StartLoadsTheExerciseTables()
         For Each tabelle As String In {"Antwort", "Bodenstelle", "KBRunwaysStart", "KBRunwaysLandung", "Zufall"}
@@ -33,6 +39,7 @@ Public Class BZFTrainerTests
         Assert.Contains("B:  Delta Echo Mike Delta Victor Köln/Bonn Rollkontrolle", Protokoll(f))
         Assert.Contains("L:  Delta Delta Victor cleared for take-off runway", Protokoll(f))
         Assert.Equal(12, Zeilen("Protokoll Sprechfunkübung Start").Length)
+        KeinDoppeltesPistenwort()
     End Sub
 
     <Fact>
@@ -44,6 +51,7 @@ Public Class BZFTrainerTests
         Assert.Contains(Zeilen("B:"), Function(z) z.Contains("Landung frei Piste"))
         Assert.Contains(Zeilen("L:"), Function(z) z.Contains("cleared to land runway"))
         Assert.Equal(12, Zeilen("Protokoll Sprechfunkübung Landung").Length)
+        KeinDoppeltesPistenwort()
     End Sub
 
     <Fact>
@@ -71,6 +79,22 @@ Public Class BZFTrainerTests
         End Using
         Assert.Equal(3, Zeilen("B:").Length)
         Assert.Single(Zeilen("Zahlenübung abgebrochen"))
+    End Sub
+
+    <Fact>
+    Public Sub DrillsAfterADepartureLogNoReply()
+        For Each drill As Action In {
+                Sub() Starte(f, "KopierenFU", "3"),
+                Sub()
+                    Using New Dialoge("Retry", "Cancel")
+                        Klick(f, "ZahlenFU")
+                    End Using
+                End Sub}
+            Durchlauf(f, "StartFU", "S")
+            Dim vorher As Integer = Protokoll(f).Length
+            drill()
+            Assert.DoesNotContain(Chr(10) & "L:", Chr(10) & Protokoll(f).Substring(vorher))
+        Next
     End Sub
 
     <Fact>
