@@ -59,7 +59,7 @@ Public Class BZFTrainer
         SprachBoden.Checked = True
         speedY = 0
         ReppoinT = InputBox("Über welchen Pflichtmeldepunkt wollen Sie starten?", "Flying Rendanix Funkübung", "S")
-        speedY = InputBox("Welche Geschwindigkeit der Sprachausgabe (Sinnvoll: 0-30)?", "Flying Rendanix Funkübung", "0")
+        speedY = Val(InputBox("Welche Geschwindigkeit der Sprachausgabe (Sinnvoll: 0-30)?", "Flying Rendanix Funkübung", "0"))
         kzgeN = Kennzeichen.Text
         kzlA = kennZ(kzgeN, 0)
         ' The short callsign is the first letter plus the last two. Example: "DEMDV" gives "D D
@@ -162,11 +162,12 @@ LabelNeu:
             For zä = 1 To anz + 1
                 SagW = TeilStr(AntW, " ", zä)
                 If SagW <> "" Then
-                    ' Every reply token must have a row whose Dateiname matches it in lower case.
-                    ' An unknown token leaves DRa empty and DRa(0) throws. The doubled quote keeps
-                    ' an apostrophe from ending the filter string.
+                    ' Each reply token is looked up by the row whose Dateiname matches it in lower
+                    ' case. A token with no row, such as a reporting point the user typed, is shown
+                    ' as it stands. The doubled quote keeps an apostrophe from ending the filter
+                    ' string.
                     Dim DRa() As DataRow = BzfDataXMLSet.Antwort.Select("Dateiname='" & Replace(LCase(SagW), "'", "''") & "'")
-                    ReT = ReT & DRa(0)(seK) & " "
+                    If DRa.Length > 0 Then ReT = ReT & DRa(0)(seK) & " " Else ReT = ReT & SagW & " "
                 End If
             Next
             Label3.Text = "Flugzeug: " & ReT
@@ -277,6 +278,8 @@ LabelNeu:
         airF(2) = "PA28"
         airF(3) = "DC9"
         alteAntwort = ""
+        flaG3 = False
+        flaG360 = False
         pAT = System.Reflection.Assembly.GetExecutingAssembly.Location
         i = Len(pAT)
         While i >= 1
@@ -293,7 +296,7 @@ LabelNeu:
         SprachBoden.Checked = True
         speedY = 0
         poI = InputBox("Über welchen Pflichtmeldepunkt fliegen Sie ein?", "Flying Rendanix Funkübung", "S")
-        speedY = InputBox("Welche Geschwindigkeit der Sprachausgabe (Sinnvoll: 0-30)?", "Flying Rendanix Funkübung", "0")
+        speedY = Val(InputBox("Welche Geschwindigkeit der Sprachausgabe (Sinnvoll: 0-30)?", "Flying Rendanix Funkübung", "0"))
         ' Caps the pause at 30 units, 9 s per token.
         If Val(speedY) > 30 Then speedY = 30
         kzgeN = Kennzeichen.Text
@@ -373,9 +376,9 @@ GlReP:
                         zähL = 1
                         tW = BzfDataXMLSet.KBRunwaysStart.Rows(rO)(2)
                         k = ZinStr(tW, ",")
-                        ' When the cell lists several taxiways separated by commas, one is drawn
-                        ' at random. k is the number of commas.
-                        If k > 0 Then tW = TeilStr(tW, ",", zuF(1, k)) Else tW = tW
+                        ' When the cell lists several taxiways separated by commas, one of the k + 1
+                        ' is drawn at random. k is the number of commas.
+                        If k > 0 Then tW = TeilStr(tW, ",", zuF(1, k + 1)) Else tW = tW
                         hsO = BzfDataXMLSet.KBRunwaysStart.Rows(rO)(3)
                         ' Hold-short runways are announced only half the time. hsoflaG counts
                         ' them, and steps 6 to 10 run only while it is non-zero.
@@ -709,7 +712,7 @@ GlReP:
                             higR = hiG4
                             SprucH = SprucH & svtH
                             AntW = kzkU & svtH
-                            If rP <> "ctr" Then
+                            If ReppoinT <> "ctr" Then
                                 SprucH = SprucH & " rr " & ReppoinT
                                 AntW = AntW & " rr " & ReppoinT & " rp2"
                             Else
@@ -782,7 +785,7 @@ GlReP:
                         zähL = 1
                         tW = BzfDataXMLSet.KBRunwaysLandung.Rows(rO)(2)
                         k = ZinStr(tW, ",")
-                        If k > 0 Then tW = TeilStr(tW, ",", zuF(1, k)) Else tW = tW
+                        If k > 0 Then tW = TeilStr(tW, ",", zuF(1, k + 1)) Else tW = tW
                         hsO = BzfDataXMLSet.KBRunwaysLandung.Rows(rO)(3)
                         If hsO <> "" Then
                             hsOG = ""
@@ -889,7 +892,7 @@ GlReP:
                         ' hiG1 ≥ 17 for a non-empty range.
                         hiG1 = zuF(16, hiG1 - 1)
                         SprucH = SprucH & " de " & ZaH(hiG1 & "00") & " ft" & " !"
-                        ReppoinT = Choose(zuF(1, 5), "Auto", "Rail", "For", "TV", "FIS", "hpat")
+                        ReppoinT = Choose(zuF(1, 6), "Auto", "Rail", "For", "TV", "FIS", "hpat")
                         ' One in three goes straight to downwind. ReppoinT "dw" then steers cases
                         ' 8 to 10.
                         If zuF(1, 3) = 3 Then
@@ -913,7 +916,8 @@ GlReP:
                         Call SaG()
                         SchritT = SchritT + 1
                     Case 9
-                        If zuF(1, 2) = 2 Then
+                        ' Downwind and the information service get no hold, and the step is skipped.
+                        If zuF(1, 2) = 2 And ReppoinT <> "dw" And ReppoinT <> "FIS" Then
                             If ReppoinT = "hpat" Then
                                 SprucH = kzkU & " mt alt and" & Choose(zuF(1, 2), " Mrcir", " Mcir")
                                 AntW = SprucH
@@ -1275,8 +1279,8 @@ GlReP:
         Randomize()
         speedY = 0
         SprachBoden.Checked = True
-        zeiL = InputBox("Wieviele Begriffe?", "Kopieren üben...", "30")
-        speedY = InputBox("Wie lange Pause? (sinnvoll: 0-100)", "Kopieren üben...", "0")
+        zeiL = Val(InputBox("Wieviele Begriffe?", "Kopieren üben...", "30"))
+        speedY = Val(InputBox("Wie lange Pause? (sinnvoll: 0-100)", "Kopieren üben...", "0"))
         ' Unlike the runway tables, every row of Zufall can be drawn.
         zeilwaV = BzfDataXMLSet.Zufall.Rows.Count - 1
 
@@ -1393,7 +1397,7 @@ BaCk:
         Dim x As MsgBoxResult
         Dim sFd As SaveFileDialog
         x = MsgBox("Vor dem Löschen speichern?", MsgBoxStyle.YesNoCancel, "Protokoll löschen...")
-        ' Only No clears the log. Yes saves it and leaves it in place, and Cancel does nothing.
+        ' No clears the log, Yes clears it once it is saved, and Cancel does nothing.
         If x = MsgBoxResult.No Then
             Protokoll.Text = ""
             Protokoll.ResetText()
@@ -1403,6 +1407,8 @@ BaCk:
             sFd.Filter = "RTF Files|*.rtf"
             If sFd.ShowDialog() = System.Windows.Forms.DialogResult.OK And sFd.FileName.Length > 0 Then
                 Protokoll.SaveFile(sFd.FileName)
+                Protokoll.Text = ""
+                Protokoll.ResetText()
             End If
         End If
     End Sub

@@ -40,17 +40,29 @@ Public Class BZFTrainerTests
         Assert.Contains("L:  Delta Delta Victor cleared for take-off runway", Protokoll(f))
         Assert.Equal(12, Zeilen("Protokoll Sprechfunkübung Start").Length)
         KeinDoppeltesPistenwort()
+        ' Cancel in the speed box means no pause.
+        Using New Dialoge("S", "Cancel")
+            Klick(f, "StartFU")
+        End Using
+        Klick(f, "Weiter")
+        Assert.StartsWith("Bodenstelle: Delta Echo Mike Delta Victor", Teil(f, "Label2").Text)
     End Sub
 
     <Fact>
     Public Sub LandingRunsToItsEndInBothLanguages()
-        For lauf As Integer = 1 To 12
+        For lauf As Integer = 1 To 20
             Teil(f, "SprachCombo").Text = If(lauf Mod 2 = 0, "English", "Deutsch")
+            Dim vorher As Integer = Protokoll(f).Length
             Durchlauf(f, "LandungFU", "NSEW"(lauf Mod 4))
+            ' Sent straight to base (steps 13 and 20), a landing has no number two, even after one with traffic.
+            Dim landung As String = Protokoll(f).Substring(vorher)
+            If Text.RegularExpressions.Regex.IsMatch(landung, "Victor (melden Sie|report) (rechter |right-hand )?(Queranflug|base) \n") Then
+                Assert.DoesNotMatch("B:.*(Nummer|number)", landung)
+            End If
         Next
         Assert.Contains(Zeilen("B:"), Function(z) z.Contains("Landung frei Piste"))
         Assert.Contains(Zeilen("L:"), Function(z) z.Contains("cleared to land runway"))
-        Assert.Equal(12, Zeilen("Protokoll Sprechfunkübung Landung").Length)
+        Assert.Equal(20, Zeilen("Protokoll Sprechfunkübung Landung").Length)
         KeinDoppeltesPistenwort()
     End Sub
 
@@ -59,7 +71,8 @@ Public Class BZFTrainerTests
         For Each fall As String() In {
                 New String() {"W", "westlich von Whiskey Höhe Eins tausend Fünf hundert"},
                 New String() {"N", "nördlich von November Höhe Zwo tausend Drei hundert"},
-                New String() {"X", "südlich von X-Ray Höhe Zwo tausend Drei hundert"}}
+                New String() {"X", "südlich von X-Ray Höhe Zwo tausend Drei hundert"},
+                New String() {"Foo", "südlich von Foo Höhe Zwo tausend Drei hundert"}}
             Starte(f, "LandungFU", fall(0))
             Klick(f, "Weiter")
             Assert.Contains("Position Eins Null Meilen " & fall(1), Teil(f, "Label3").Text)
@@ -69,6 +82,10 @@ Public Class BZFTrainerTests
     <Fact>
     Public Sub CopyDrillPlaysAsManyTermsAsAsked()
         Starte(f, "KopierenFU", "4")
+        Assert.Equal(4, Zeilen("B:").Length)
+        Using New Dialoge("Cancel", "Cancel")
+            Klick(f, "KopierenFU")
+        End Using
         Assert.Equal(4, Zeilen("B:").Length)
     End Sub
 
@@ -139,7 +156,8 @@ Public Class BZFTrainerTests
             Klick(f, "Loeschen")
         End Using
         Assert.Contains("Funkprotokoll", File.ReadAllText(datei))
-        Assert.Equal("Funkprotokoll", Protokoll(f))
+        Assert.Equal("", Protokoll(f))
+        Teil(f, "Protokoll").Text = "Funkprotokoll"
         Using New Dialoge("No")
             Klick(f, "Loeschen")
         End Using
