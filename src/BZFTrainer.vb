@@ -142,7 +142,6 @@ BaCk:
         Next
 
 LabelNeu:
-        ' Label Neu
         If alteAntwort <> "" Then
             Protokoll.SelectionFont = New Font("Arial Narrow", 8, FontStyle.Bold)
             Protokoll.AppendText("L:  ")
@@ -539,7 +538,7 @@ GlReP:
                         rI(3) = " Fly Hea " & kennZ(Strings.Right("0" & zuF(1, 35), 2) & "0", 0) & " deg"
                         rI(4) = " fsa"
                         ' poI is reused as scratch. ReppoinT below takes whichever value poI got
-                        ' last, and only the draw at 506 can give N, S, E or W.
+                        ' last, and only the reporting-point draw below can give N, S, E or W.
                         poI = Choose(zuF(1, 4), "Auto", "rail", "TV", "For")
                         rI(5) = " cont unt " + poI & " ap " & poI & rI(zuF(1, 4))
                         rI(6) = " cont " & Choose(zuF(1, 2), "le ", "ri ") & "off " & Choose(zuF(1, 2), "Auto", "rail")
@@ -623,7 +622,7 @@ GlReP:
                         rI(2) = " TR Hea " & kennZ(Strings.Right("0" & zuF(1, 35), 2) & "0", 0) & " deg"
                         rI(3) = " Fly Hea " & kennZ(Strings.Right("0" & zuF(1, 35), 2) & "0", 0) & " deg"
                         SprucH = SprucH & " ! " & rI(zuF(1, 3)) & " ! " & HiG(1) & " ! " & Choose(zuF(1, 2), " rr " & ReppoinT, " rl ctr")
-                        ' Setting "ctr" here sends the route past case 21 just as at 517.
+                        ' Setting "ctr" here sends the route past case 21, as case 15 does.
                         ' ReppointanT already holds the point for case 23.
                         ReppoinT = "ctr"
                         AntW = SprucH & " rp2"
