@@ -1326,8 +1326,8 @@ GlReP:
 
     Private Sub ZahlenFU_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ZahlenFU.Click
         Dim t, m, ret As Object
-        Dim qatze As Object
-        Dim drIt As Object
+        Dim arT As Object
+        Dim zahL As Object
         ' Zahlenübung
 
         alteAntwort = ""
@@ -1336,22 +1336,22 @@ GlReP:
         speedY = 0
         Protokoll.SelectionFont = New Font("Arial Narrow", 8, FontStyle.Bold)
         Protokoll.AppendText("Protokoll Zahlenübung am " & Now & Chr(10))
-        drIt = zuF(1, 999)
+        zahL = zuF(1, 999)
 BaCk:
-        qatze = zuF(1, 3)
-        If qatze = 1 Then
-            drIt = zuF(1, 999)
-            SprucH = ZaH(drIt)
-        ElseIf qatze = 2 Then
+        arT = zuF(1, 3)
+        If arT = 1 Then
+            zahL = zuF(1, 999)
+            SprucH = ZaH(zahL)
+        ElseIf arT = 2 Then
             ' Appending "00" gives round hundreds from 100 to 99900, which exercises the
             ' Tausend/Hundert branches of ZaH.
-            drIt = zuF(1, 999) & "00"
-            SprucH = ZaH(drIt)
-        ElseIf qatze = 3 Then
+            zahL = zuF(1, 999) & "00"
+            SprucH = ZaH(zahL)
+        ElseIf arT = 3 Then
             t = zuF(112, 137)
             m = zuF(0, 9)
             ret = Choose(zuF(1, 4), "00", "25", "50", "75")
-            drIt = t & "," & m & ret
+            zahL = t & "," & m & ret
             ' A frequency such as "121,750" is spoken as "1 2 1 dec 7 5". Only the first digit of
             ' ret is spoken, and it is left out when it is 0.
             If Strings.Left(ret, 1) = "0" Then
@@ -1363,7 +1363,7 @@ BaCk:
         Dim re As MsgBoxResult
         ' The number is shown first and played only after the box closes, so the user says it
         ' before hearing it. Cancel still plays the last number once before the drill ends.
-        re = MsgBox(drIt, MsgBoxStyle.RetryCancel, "Sagen Sie die Zahl:")
+        re = MsgBox(zahL, MsgBoxStyle.RetryCancel, "Sagen Sie die Zahl:")
         SprachBoden.Checked = True
         Call SaG()
         If re <> MsgBoxResult.Cancel Then GoTo BaCk
