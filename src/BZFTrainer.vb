@@ -5,52 +5,38 @@
 ''' </summary>
 Public Class BZFTrainer
     Dim kzgeN, kzlA, kzkU, hP, rwY, tW, hsO, hsOG As String
-    Dim i, rO As Int32
+    Dim rO As Int32
     Dim HiG(10), rI(10) As Object
-    Dim zeiL, zeilwaV, ausstieG As Integer
-    Dim ordneR, pauS As String
-    Dim SprucH, RücK, SpracH As Object
+    Dim ausstieG As Integer
+    Dim SprucH As Object
     Dim AntW As String
-    Dim ReppoinT, ReppointanT, DonholD As Object
+    Dim ReppoinT, ReppointanT As Object
     Dim hiG1, higR, hiG2, hiG3, hiG4, higZ As Integer
-    Dim riG As Object
     ''' <summary>
     ''' ProG selects the exercise (1 departure, 2 landing). SchritT is the step the next Weiter
     ''' click runs; a value with no Case ends the exercise.
     ''' </summary>
     Dim ProG, SchritT As Integer
     Dim speedY As Object
-    Dim i9, hsoflaG, airC As Int32
+    Dim hsoflaG, airC As Int32
     ''' <summary>
     ''' airF is used from index 1 to 3, matching zuF(1, 3).
     ''' </summary>
     Dim airF(3), antwV, poI, fsT, scnD, thrD, frtH, svtH, rP As String
     Dim sixT As Object
     Dim vacflaG As Boolean
-    Dim pAT, alteAntwort, dirE, rE As String
+    Dim alteAntwort, dirE, rE As String
     Dim altI As Integer
     Dim ctrfeI, flaG3, flaG360 As Boolean
-    Dim jet, gle As Date
 
     Private Sub StartFU_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StartFU.Click
         ' Starten aufgrund Pflichtmelde- bzw. Wendepunkt
-        Dim i As Int32
         Randomize()
         ProG = 1
         airF(1) = "C182"
         airF(2) = "PA28"
         airF(3) = "DC9"
         alteAntwort = ""
-        pAT = System.Reflection.Assembly.GetExecutingAssembly.Location
-        i = Len(pAT)
-        While i >= 1
-            If Mid(pAT, i, 1) = "\" Then GoTo 99
-            i = i - 1
-        End While
-99:
-        ' Keeps the assembly path up to and including its last backslash. With no backslash i is 0
-        ' and pAT becomes empty.
-        pAT = Strings.Left(pAT, i)
         Senden.Show()
         Label2.Visible = True
         Label3.Visible = False
@@ -104,7 +90,6 @@ BaCk:
         If k = 0 Then k = Len(SprucH) + 1
         s = Mid(SprucH, j, k - j)
         j = k + 1
-        jet = Now
         If Not speedY = 0 Then
             ' The pause before each token is 300 ms per unit. Example: 10 gives 3 s, and "!"
             ' tokens wait too.
@@ -270,7 +255,6 @@ LabelNeu:
 
     Private Sub LandungFU_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LandungFU.Click
         ' Fluglehrerlandung aufgrund Pflichtmelde- bzw. Wendepunkt
-        Dim i As Int32
         Randomize()
         ProG = 2
         airF(1) = "C182"
@@ -279,14 +263,6 @@ LabelNeu:
         alteAntwort = ""
         flaG3 = False
         flaG360 = False
-        pAT = System.Reflection.Assembly.GetExecutingAssembly.Location
-        i = Len(pAT)
-        While i >= 1
-            If Mid(pAT, i, 1) = "\" Then GoTo 88
-            i = i - 1
-        End While
-88:
-        pAT = Strings.Left(pAT, i)
         Senden.Show()
         Label2.Visible = True
         Label3.Visible = False
@@ -332,7 +308,7 @@ LabelNeu:
     Private Sub Weiter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Weiter.Click
         Static RrW As String = ""
         Dim ReT As String
-        Dim i, zähL, k, zä As Integer
+        Dim k, zä As Integer
         Label3.Visible = False
         TextAntwort.Checked = False
 ' Optional steps skip by moving SchritT and jumping here, so the next step runs in the same click.
@@ -371,13 +347,11 @@ GlReP:
 
                         rwY = BzfDataXMLSet.KBRunwaysStart.Rows(rO)(0)
                         hP = BzfDataXMLSet.KBRunwaysStart.Rows(rO)(1)
-                        i = 0
-                        zähL = 1
                         tW = BzfDataXMLSet.KBRunwaysStart.Rows(rO)(2)
                         k = ZinStr(tW, ",")
                         ' When the cell lists several taxiways separated by commas, one of the k + 1
                         ' is drawn at random. k is the number of commas.
-                        If k > 0 Then tW = TeilStr(tW, ",", zuF(1, k + 1)) Else tW = tW
+                        If k > 0 Then tW = TeilStr(tW, ",", zuF(1, k + 1))
                         hsO = BzfDataXMLSet.KBRunwaysStart.Rows(rO)(3)
                         ' Hold-short runways are announced only half the time. hsoflaG counts
                         ' them, and steps 6 to 10 run only while it is non-zero.
@@ -780,11 +754,9 @@ GlReP:
                         rO = zuF(2, BzfDataXMLSet.KBRunwaysLandung.Rows.Count - 1)
                         rwY = BzfDataXMLSet.KBRunwaysLandung.Rows(rO)(0)
                         hP = BzfDataXMLSet.KBRunwaysLandung.Rows(rO)(1)
-                        i = 0
-                        zähL = 1
                         tW = BzfDataXMLSet.KBRunwaysLandung.Rows(rO)(2)
                         k = ZinStr(tW, ",")
-                        If k > 0 Then tW = TeilStr(tW, ",", zuF(1, k + 1)) Else tW = tW
+                        If k > 0 Then tW = TeilStr(tW, ",", zuF(1, k + 1))
                         hsO = BzfDataXMLSet.KBRunwaysLandung.Rows(rO)(3)
                         If hsO <> "" Then
                             hsOG = ""
@@ -1258,23 +1230,13 @@ GlReP:
 
     Private Sub KopierenFU_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KopierenFU.Click
         ' Kopieren üben
-        Dim i As Int32
         Dim zeiL, zeilwaV, zä As Integer
         Dim AP As String
         Dim zeilNr As Int32
         alteAntwort = ""
         AntW = ""
-        pAT = System.Reflection.Assembly.GetExecutingAssembly.Location
-        i = Len(pAT)
-        While i >= 1
-            If Mid(pAT, i, 1) = "\" Then GoTo 87
-            i = i - 1
-        End While
-87:
-
         Protokoll.SelectionFont = New Font("Arial Narrow", 8, FontStyle.Bold)
         Protokoll.AppendText("Protokoll Kopieren üben am " & Now & Chr(10))
-        DonholD = True
         Randomize()
         speedY = 0
         SprachBoden.Checked = True
