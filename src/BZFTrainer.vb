@@ -17,7 +17,7 @@ Public Class BZFTrainer
     ''' click runs; a value with no Case ends the exercise.
     ''' </summary>
     Dim ProG, SchritT As Integer
-    Dim speedY As Object
+    Dim pauS As Object
     Dim hsoflaG, airC As Int32
     ''' <summary>
     ''' airF is used from index 1 to 3, matching zuF(1, 3).
@@ -43,9 +43,9 @@ Public Class BZFTrainer
         TextAntwort.Checked = False
         TextBoden.Checked = True
         SprachBoden.Checked = True
-        speedY = 0
+        pauS = 0
         ReppoinT = InputBox("Über welchen Pflichtmeldepunkt wollen Sie starten?", "Flying Rendanix Funkübung", "S")
-        speedY = Val(InputBox("Welche Geschwindigkeit der Sprachausgabe (Sinnvoll: 0-30)?", "Flying Rendanix Funkübung", "0"))
+        pauS = Val(InputBox("Welche Geschwindigkeit der Sprachausgabe (Sinnvoll: 0-30)?", "Flying Rendanix Funkübung", "0"))
         kzgeN = Kennzeichen.Text
         kzlA = kennZ(kzgeN, 0)
         ' The short callsign is the first letter plus the last two. Example: "DEMDV" gives "D D
@@ -90,10 +90,10 @@ BaCk:
         If k = 0 Then k = Len(SprucH) + 1
         s = Mid(SprucH, j, k - j)
         j = k + 1
-        If Not speedY = 0 Then
+        If Not pauS = 0 Then
             ' The pause before each token is 300 ms per unit. Example: 10 gives 3 s, and "!"
             ' tokens wait too.
-            System.Threading.Thread.Sleep(300 * speedY)
+            System.Threading.Thread.Sleep(300 * pauS)
         End If
         ' "!" is a pause marker with no sound file. Every other token is a resource name in the
         ' chosen language.
@@ -269,11 +269,11 @@ LabelNeu:
         TextAntwort.Checked = False
         TextBoden.Checked = True
         SprachBoden.Checked = True
-        speedY = 0
+        pauS = 0
         poI = InputBox("Über welchen Pflichtmeldepunkt fliegen Sie ein?", "Flying Rendanix Funkübung", "S")
-        speedY = Val(InputBox("Welche Geschwindigkeit der Sprachausgabe (Sinnvoll: 0-30)?", "Flying Rendanix Funkübung", "0"))
+        pauS = Val(InputBox("Welche Geschwindigkeit der Sprachausgabe (Sinnvoll: 0-30)?", "Flying Rendanix Funkübung", "0"))
         ' Caps the pause at 30 units, 9 s per token.
-        If Val(speedY) > 30 Then speedY = 30
+        If pauS > 30 Then pauS = 30
         kzgeN = Kennzeichen.Text
         kzlA = kennZ(kzgeN, 0)
         kzkU = kennZ(Strings.Left(kzgeN, 1) + Strings.Right(kzgeN, 2), 0)
@@ -1238,10 +1238,10 @@ GlReP:
         Protokoll.SelectionFont = New Font("Arial Narrow", 8, FontStyle.Bold)
         Protokoll.AppendText("Protokoll Kopieren üben am " & Now & Chr(10))
         Randomize()
-        speedY = 0
+        pauS = 0
         SprachBoden.Checked = True
         zeiL = Val(InputBox("Wieviele Begriffe?", "Kopieren üben...", "30"))
-        speedY = Val(InputBox("Wie lange Pause? (sinnvoll: 0-100)", "Kopieren üben...", "0"))
+        pauS = Val(InputBox("Wie lange Pause? (sinnvoll: 0-100)", "Kopieren üben...", "0"))
         ' Unlike the runway tables, every row of Zufall can be drawn.
         zeilwaV = BzfDataXMLSet.Zufall.Rows.Count - 1
 
@@ -1295,7 +1295,7 @@ GlReP:
         alteAntwort = ""
         AntW = ""
         Randomize()
-        speedY = 0
+        pauS = 0
         Protokoll.SelectionFont = New Font("Arial Narrow", 8, FontStyle.Bold)
         Protokoll.AppendText("Protokoll Zahlenübung am " & Now & Chr(10))
         zahL = zuF(1, 999)
