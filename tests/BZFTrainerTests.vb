@@ -1,6 +1,6 @@
 Imports System.IO
 
-''' <summary>One test a job, driving the real form through its buttons.</summary>
+''' <summary>Drives the real form through its buttons, as a user does.</summary>
 Public Class BZFTrainerTests
     Implements IDisposable
     Private ReadOnly f As New BZFTrainer
