@@ -892,7 +892,7 @@ GlReP:
                             If ReppoinT = "hpat" Then
                                 SprucH = kzkU & " mt alt and" & Choose(zuF(1, 2), " Mrcir", " Mcir")
                                 AntW = SprucH
-                            ElseIf (Not (ReppoinT = "dw" Or ReppoinT = "FIS")) Then
+                            Else
                                 SprucH = kzkU & " mt alt and hpos " & ReppoinT
                                 AntW = SprucH
                             End If
